@@ -26,7 +26,7 @@ Partial Class Boote
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BooteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AutoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MotorräderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FlugzeugeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Label32 = New System.Windows.Forms.Label
@@ -119,7 +119,7 @@ Partial Class Boote
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.Transparent
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.BooteToolStripMenuItem, Me.MotorräderToolStripMenuItem, Me.FlugzeugeToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.AutoToolStripMenuItem, Me.MotorräderToolStripMenuItem, Me.FlugzeugeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1190, 24)
@@ -139,11 +139,11 @@ Partial Class Boote
         Me.SchließenToolStripMenuItem.Size = New System.Drawing.Size(125, 22)
         Me.SchließenToolStripMenuItem.Text = "&Schließen"
         '
-        'BooteToolStripMenuItem
+        'AutoToolStripMenuItem
         '
-        Me.BooteToolStripMenuItem.Name = "BooteToolStripMenuItem"
-        Me.BooteToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
-        Me.BooteToolStripMenuItem.Text = "&Auto"
+        Me.AutoToolStripMenuItem.Name = "AutoToolStripMenuItem"
+        Me.AutoToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
+        Me.AutoToolStripMenuItem.Text = "&Auto"
         '
         'MotorräderToolStripMenuItem
         '
@@ -991,5 +991,5 @@ Partial Class Boote
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents dragtxt As System.Windows.Forms.TextBox
     Friend WithEvents supertxt As System.Windows.Forms.TextBox
-    Friend WithEvents BooteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AutoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

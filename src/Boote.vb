@@ -8,7 +8,7 @@ Public Class Boote
         Me.Close()
     End Sub
 
-    Private Sub BooteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BooteToolStripMenuItem.Click
+    Private Sub AutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoToolStripMenuItem.Click
         Einstelllungen.Show()
     End Sub
 

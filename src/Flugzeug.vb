@@ -19,10 +19,7 @@ Public Class Flugzeug
     Private Sub MotorräderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MotorräderToolStripMenuItem.Click
         My.Forms.Rad.Show()
     End Sub
-    ''' <summary>
-    ''' This item is labelled "Auto" but opens Einstelllungen.
-    ''' </summary>
-    Private Sub FlugzeugeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FlugzeugeToolStripMenuItem.Click
+    Private Sub AutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoToolStripMenuItem.Click
         My.Forms.Einstelllungen.Show()
     End Sub
 End Class

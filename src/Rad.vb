@@ -17,7 +17,7 @@ Public Class Rad
         Boote.Show()
     End Sub
 
-    Private Sub MotorräderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MotorräderToolStripMenuItem.Click
+    Private Sub AutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoToolStripMenuItem.Click
         Einstelllungen.Show()
     End Sub
 
